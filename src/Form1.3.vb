@@ -5,6 +5,14 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+    End Sub
+
     '''<summary>
     ''' Required method for Designer support - do not modify
     ''' the contents of this method with the code editor.

@@ -23,7 +23,7 @@ Partial Public Class Form1
     ''' Starting limits for each mode. Any mode value not set here, such as BELAlivePointTime,
     ''' starts at the Double default of 0.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TDMTimelimit = 30
         DMTimelimit = 30
         SDTimelimit = 0
@@ -82,7 +82,7 @@ Partial Public Class Form1
         End If
 
         ' Each entry has the form "gametype <mode> map <name>", e.g. "gametype tdm map
-        ' mp_carentan". Deleting an entry relies on matching this exact string.
+        ' mp_carentan".
         Lb_MapRotation.Items.Add("gametype " & gametype & " " & "map " & Tb_MapName.Text)
         ' Leaves the "mp_" prefix in the box so the next map name only needs its suffix.
         Tb_MapName.Text = "mp_"
@@ -98,9 +98,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub B_DeleteMapRotationItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_DeleteMapRotationItem.Click
-        ' Remove deletes the first item equal to the selected string. When a map and mode were
-        ' added twice, that may be an earlier row than the highlighted one.
-        Lb_MapRotation.Items.Remove(Lb_MapRotation.SelectedItem)
+        ' RemoveAt deletes the highlighted row itself, even when the same map and mode were added
+        ' twice. With no row highlighted, SelectedIndex is -1 and nothing is removed.
+        If Lb_MapRotation.SelectedIndex >= 0 Then Lb_MapRotation.Items.RemoveAt(Lb_MapRotation.SelectedIndex)
     End Sub
 
     Private Sub B_ColorServerNameNormal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_ColorServerNameNormal.Click

@@ -382,7 +382,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Cb_PrivateServer_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cb_PrivateServer_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cb_PrivateServer.CheckedChanged
 
         Dim TrueHolder As Boolean = True
 

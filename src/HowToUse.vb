@@ -23,7 +23,7 @@ Public Class HowToUse
         '
         Me.Lb_Steps.Location = New System.Drawing.Point(12, 12)
         Me.Lb_Steps.Name = "Lb_Steps"
-        Me.Lb_Steps.Size = New System.Drawing.Size(416, 200)
+        Me.Lb_Steps.Size = New System.Drawing.Size(416, 150)
         Me.Lb_Steps.Text = "1. General tab: pick a game type, type the map name after ""mp_"" and press Add to Rotation. " & _
             "Repeat for each map, in the order the server should play them." & vbCrLf & vbCrLf & _
             "2. Fill in the server name, message of the day and the other settings on the General, Weapons, " & _
@@ -34,7 +34,7 @@ Public Class HowToUse
         'B_OK
         '
         Me.B_OK.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.B_OK.Location = New System.Drawing.Point(353, 220)
+        Me.B_OK.Location = New System.Drawing.Point(353, 170)
         Me.B_OK.Name = "B_OK"
         Me.B_OK.Size = New System.Drawing.Size(75, 24)
         Me.B_OK.Text = "OK"
@@ -43,7 +43,7 @@ Public Class HowToUse
         '
         Me.AcceptButton = Me.B_OK
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(440, 256)
+        Me.ClientSize = New System.Drawing.Size(440, 206)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.B_OK, Me.Lb_Steps})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False

@@ -211,18 +211,26 @@ Public Class Form1Tests
     ''' </summary>
     Private Shared Sub Answer(main As Form, click As Action, ParamArray steps() As Action(Of Form))
         Dim answered As New List(Of Form)
+        Dim failure As Exception = Nothing
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        Dim window As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(
                                            Function(f) f IsNot main AndAlso f.Visible AndAlso Not answered.Contains(f))
                                        If window IsNot Nothing AndAlso answered.Count < steps.Length Then
                                            answered.Add(window)
-                                           steps(answered.Count - 1)(window)
+                                           Try
+                                               steps(answered.Count - 1)(window)
+                                           Catch ex As Exception
+                                               ' Closed, so that a failed step ends the test instead of leaving it waiting.
+                                               failure = ex
+                                               window.Close()
+                                           End Try
                                        End If
                                    End Sub
             timer.Start()
             click()
         End Using
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("A window's step failed: " & failure.Message)
         Assert.Equal(steps.Length, answered.Count)
     End Sub
 

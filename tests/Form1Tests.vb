@@ -171,12 +171,7 @@ Public Class Form1Tests
 
             Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "cancelled.cfg")
             File.Delete(path)
-            Answer(main, Sub() main.MenuItem3.PerformClick(),
-                   Sub(notice) Click(notice, "OK"),
-                   Sub(dialog)
-                       EditableComboBox(dialog).Text = path
-                       Click(dialog, "Cancel")
-                   End Sub)
+            AnswerSaveConfig(main, path, "Cancel")
             Assert.False(File.Exists(path))
         End Using
     End Sub
@@ -237,16 +232,21 @@ Public Class Form1Tests
     ''' <summary>Saves through File > Save Config into a new file, and returns its lines.</summary>
     Private Shared Function SaveConfig(main As Form1) As String()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".cfg")
-        Answer(main, Sub() main.MenuItem3.PerformClick(),
-               Sub(notice) Click(notice, "OK"),
-               Sub(dialog)
-                   EditableComboBox(dialog).Text = path
-                   Click(dialog, "Save")
-               End Sub)
+        AnswerSaveConfig(main, path, "Save")
         Dim lines() As String = File.ReadAllLines(path)
         File.Delete(path)
         Return lines
     End Function
+
+    ''' <summary>Clicks File > Save Config, answers the notice, types path into the save dialog and clicks button.</summary>
+    Private Shared Sub AnswerSaveConfig(main As Form1, path As String, button As String)
+        Answer(main, Sub() main.MenuItem3.PerformClick(),
+               Sub(notice) Click(notice, "OK"),
+               Sub(dialog)
+                   EditableComboBox(dialog).Text = path
+                   Click(dialog, button)
+               End Sub)
+    End Sub
 
     Private Shared Function Descendants(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))

@@ -228,9 +228,10 @@ Partial Public Class Form1
     ''' Copies the text boxes into the stored values of the selected mode only, so the other modes
     ''' keep theirs. Run this before switching modes, because each mode's CheckedChanged handler
     ''' overwrites the boxes with that mode's stored values. Each Text is converted to Double under
-    ''' the current culture, and an empty or non-numeric entry throws InvalidCastException.
+    ''' the current culture; if a box that the mode uses is empty or non-numeric, nothing is stored.
     ''' </summary>
     Private Sub B_ApplyGTSSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not LimitBoxesHoldNumbers() Then Exit Sub
         Dim checkam As Boolean
         checkam = True
 
@@ -264,6 +265,21 @@ Partial Public Class Form1
             RERoundLimit = Tb_RoundLimit.Text
         End If
     End Sub
+
+    ''' <summary>
+    ''' True when each enabled limit box, that is each box the selected mode uses, holds a number.
+    ''' Otherwise it tells the user and returns False.
+    ''' </summary>
+    Private Function LimitBoxesHoldNumbers() As Boolean
+        Dim box As System.Windows.Forms.TextBox
+        For Each box In New System.Windows.Forms.TextBox() {Tb_Timelimit, Tb_Fraglimit, Tb_GracePeriod, Tb_RoundLength, Tb_RoundLimit, Tb_AlivePointTime}
+            If box.Enabled And Not IsNumeric(box.Text) Then
+                MsgBox("Each limit must be a number.", MsgBoxStyle.Exclamation)
+                Return False
+            End If
+        Next
+        Return True
+    End Function
 
     ''' <summary>
     ''' Disables the boxes that DM does not use and loads DM's stored limits. A disabled box keeps

@@ -490,13 +490,13 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub B_ApplyGTSSettings_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_ApplyGTSSettings.Click
 
+        If Not LimitBoxesHoldNumbers() Then Exit Sub
         Dim TrueHolder As Boolean = True
 
         ' if TDM is selcted then put the Text Box values into the variables
         If Rb_TDM.Checked = TrueHolder Then
-            ' Option Strict Off converts the text to Double using the current culture; empty or
-            ' non-numeric text throws InvalidCastException, and any field assigned earlier in this
-            ' handler stays changed.
+            ' Option Strict Off converts the text to Double using the current culture; the check
+            ' above has made sure that each box this mode uses holds a number.
             TDMTimelimit = Tb_Timelimit.Text
             TDMFraglimit = Tb_Fraglimit.Text
         End If

@@ -109,8 +109,12 @@ Public Class Form1Tests
             Assert.Equal("12", main.Tb_Timelimit.Text)
             Assert.Equal("20", main.Tb_GracePeriod.Text)
 
+            main.Tb_Timelimit.Text = "5"
             main.Tb_Fraglimit.Text = ""
-            Assert.Throws(Of InvalidCastException)(Sub() main.B_ApplyGTSSettings.PerformClick())
+            Answer(main, Sub() main.B_ApplyGTSSettings.PerformClick(), Sub(notice) Click(notice, "OK"))
+            main.Rb_RE.Checked = True
+            main.Rb_SD.Checked = True
+            Assert.Equal(New String() {"12", "10"}, {main.Tb_Timelimit.Text, main.Tb_Fraglimit.Text})
         End Using
     End Sub
 

@@ -59,25 +59,22 @@ Partial Public Class Form1
 
     Private Sub B_AddtoRotation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_AddtoRotation.Click
 
-        Dim checkam As Boolean
-        checkam = True
-
         ' Each If overwrites gametype, so if several buttons reported Checked, the last test would
         ' win. If none is checked, gametype keeps the value from the previous add, or Nothing on
         ' the first add, which concatenates as nothing.
-        If Rb_Deathmatch.Checked = checkam Then
+        If Rb_Deathmatch.Checked Then
             gametype = "dm"
         End If
-        If Rb_TeamDeathmatch.Checked = checkam Then
+        If Rb_TeamDeathmatch.Checked Then
             gametype = "tdm"
         End If
-        If Rb_SearchandDestroy.Checked = checkam Then
+        If Rb_SearchandDestroy.Checked Then
             gametype = "sd"
         End If
-        If Rb_BehindEnemyLines.Checked = checkam Then
+        If Rb_BehindEnemyLines.Checked Then
             gametype = "bel"
         End If
-        If Rb_Retrieval.Checked = checkam Then
+        If Rb_Retrieval.Checked Then
             gametype = "re"
         End If
 
@@ -232,32 +229,30 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub B_ApplyGTSSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Not LimitBoxesHoldNumbers() Then Exit Sub
-        Dim checkam As Boolean
-        checkam = True
 
-        If Rb_TDM.Checked = checkam Then
+        If Rb_TDM.Checked Then
             TDMTimelimit = Tb_Timelimit.Text
             TDMFraglimit = Tb_Fraglimit.Text
         End If
 
 
-        If Rb_DM.Checked = checkam Then
+        If Rb_DM.Checked Then
             DMTimelimit = Tb_Timelimit.Text
             DMFraglimit = Tb_Fraglimit.Text
         End If
-        If Rb_SD.Checked = checkam Then
+        If Rb_SD.Checked Then
             SDGracePeriod = Tb_GracePeriod.Text
             SDTimelimit = Tb_Timelimit.Text
             SDFraglimit = Tb_Fraglimit.Text
             SDRoundLength = Tb_RoundLength.Text
             SDRoundLimit = Tb_RoundLimit.Text
         End If
-        If Rb_BEL.Checked = checkam Then
+        If Rb_BEL.Checked Then
             BELAlivePointTime = Tb_AlivePointTime.Text
             BELTimelimit = Tb_Timelimit.Text
             BELFraglimit = Tb_Fraglimit.Text
         End If
-        If Rb_RE.Checked = checkam Then
+        If Rb_RE.Checked Then
             REGracePeriod = Tb_GracePeriod.Text
             RETimelimit = Tb_Timelimit.Text
             REFraglimit = Tb_Fraglimit.Text
@@ -409,10 +404,8 @@ Partial Public Class Form1
     ''' checked.
     ''' </summary>
     Private Sub Cb_PrivateServer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim checkam As Boolean
-        checkam = True
 
-        If Cb_PrivateServer.Checked = checkam Then
+        If Cb_PrivateServer.Checked Then
             Tb_PrivatePassword.Enabled = True
             Tb_NumPrivateClients.Enabled = True
         Else

@@ -1,4 +1,3 @@
-Imports Scripting
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -4,7 +4,6 @@ Partial Public Class Form1
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart8()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Form1))
-        Dim ctrls() As System.Windows.Forms.Control
         Me.Rb_ShowObjectCarrierYes.AccessibleDescription = resources.GetObject("Rb_ShowObjectCarrierYes.AccessibleDescription")
         Me.Rb_ShowObjectCarrierYes.AccessibleName = resources.GetObject("Rb_ShowObjectCarrierYes.AccessibleName")
         Me.Rb_ShowObjectCarrierYes.Anchor = CType(resources.GetObject("Rb_ShowObjectCarrierYes.Anchor"), System.Windows.Forms.AnchorStyles)
@@ -179,10 +178,7 @@ Partial Public Class Form1
         Me.Gb_DrawAvatar.Anchor = CType(resources.GetObject("Gb_DrawAvatar.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.Gb_DrawAvatar.BackColor = System.Drawing.Color.DarkOrange
         Me.Gb_DrawAvatar.BackgroundImage = CType(resources.GetObject("Gb_DrawAvatar.BackgroundImage"), System.Drawing.Image)
-        ctrls = New System.Windows.Forms.Control(1) {}
-        ctrls(0) = Me.Rb_DrawFriendNo
-        ctrls(1) = Me.Rb_DrawFriendYes
-        Me.Gb_DrawAvatar.Controls.AddRange(ctrls)
+        Me.Gb_DrawAvatar.Controls.AddRange(New System.Windows.Forms.Control() {Me.Rb_DrawFriendNo, Me.Rb_DrawFriendYes})
         Me.Gb_DrawAvatar.Dock = CType(resources.GetObject("Gb_DrawAvatar.Dock"), System.Windows.Forms.DockStyle)
         Me.Gb_DrawAvatar.Enabled = CType(resources.GetObject("Gb_DrawAvatar.Enabled"), Boolean)
         Me.Gb_DrawAvatar.Font = CType(resources.GetObject("Gb_DrawAvatar.Font"), System.Drawing.Font)

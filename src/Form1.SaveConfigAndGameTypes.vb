@@ -21,11 +21,8 @@ Partial Public Class Form1
 
         'initiate variables
         
-        Dim TrueHolder As Boolean = True
         Dim CheatsTracker As Integer
-        Dim ServerTypeTracker As Integer
         Dim VoteTracker As Integer
-        Dim DedicatedServerTracker As Integer
         Dim MapCycleCounter As Integer
         Dim FriendlyFireTracker As Integer
         Dim ServerTypeHolder As Integer
@@ -77,14 +74,14 @@ Partial Public Class Form1
                 sw.WriteLine("seta rconPassword " & """" & Tb_RCONPass.Text & """")
 
                 'Outputs Friendly Fire
-                If Rb_FriendlyFireYes.Checked = TrueHolder Then FriendlyFireTracker = 1
-                If Rb_FriendlyFireNo.Checked = TrueHolder Then FriendlyFireTracker = 0
-                If Rb_FriendlyFireReflect.Checked = TrueHolder Then FriendlyFireTracker = 2
+                If Rb_FriendlyFireYes.Checked Then FriendlyFireTracker = 1
+                If Rb_FriendlyFireNo.Checked Then FriendlyFireTracker = 0
+                If Rb_FriendlyFireReflect.Checked Then FriendlyFireTracker = 2
                 sw.WriteLine("seta scr_friendlyfire " & """" & FriendlyFireTracker & """")
 
                 'Outputs Cheats On / Off
-                If Rb_CheatsOn.Checked = TrueHolder Then CheatsTracker = 1
-                If Rb_CheatsOff.Checked = TrueHolder Then CheatsTracker = 0
+                If Rb_CheatsOn.Checked Then CheatsTracker = 1
+                If Rb_CheatsOff.Checked Then CheatsTracker = 0
                 sw.WriteLine("seta sv_cheats " & """" & CheatsTracker & """")
 
                 'Outputs Max Clients
@@ -94,9 +91,9 @@ Partial Public Class Form1
                 sw.WriteLine("seta sv_maxPing " & """" & Tb_MaxPing.Text & """")
 
                 'Outputs Server Types
-                If Rb_ServerTypeListen.Checked = TrueHolder Then ServerTypeHolder = 0
-                If Rb_ServerTypeLAN.Checked = TrueHolder Then ServerTypeHolder = 1
-                If Rb_ServerTypeInternet.Checked = TrueHolder Then
+                If Rb_ServerTypeListen.Checked Then ServerTypeHolder = 0
+                If Rb_ServerTypeLAN.Checked Then ServerTypeHolder = 1
+                If Rb_ServerTypeInternet.Checked Then
                     ServerTypeHolder = 2
                     sw.WriteLine("seta sv_gamespy " & """1""")
                 Else
@@ -106,8 +103,8 @@ Partial Public Class Form1
 
 
                 'Outputs Allow Voting
-                If Rb_AllowVotingYes.Checked = TrueHolder Then VoteTracker = 1
-                If Rb_AllowVotingNo.Checked = TrueHolder Then VoteTracker = 0
+                If Rb_AllowVotingYes.Checked Then VoteTracker = 1
+                If Rb_AllowVotingNo.Checked Then VoteTracker = 0
                 ' Both cvar names receive the same value, so the two vote settings never differ in
                 ' the output.
                 sw.WriteLine("seta g_allowvote " & """" & VoteTracker & """")
@@ -115,13 +112,13 @@ Partial Public Class Form1
 
 
                 'Outputs Private Server Configs
-                If Cb_PrivateServer.Checked = TrueHolder Then
+                If Cb_PrivateServer.Checked Then
                     sw.WriteLine("seta g_privateclients " & """" & Tb_NumPrivateClients.Text & """")
                     sw.WriteLine("seta g_privatepassword " & """" & Tb_PrivatePassword.Text & """")
                 End If
 
                 'Outputs Allow Downloading
-                If Rb_AllowDownloadYes.Checked = TrueHolder Then
+                If Rb_AllowDownloadYes.Checked Then
                     sw.WriteLine("seta sv_allowDownload """ & "1" & """")
                 Else : sw.WriteLine("seta sv_allowDownload """ & "0" & """")
                 End If
@@ -132,7 +129,7 @@ Partial Public Class Form1
 
                 sw.WriteLine("// WEAPONS SETTINGS")
                 ' Outputs Bar Config
-                If Cb_AllowBAR.Checked = TrueHolder Then
+                If Cb_AllowBAR.Checked Then
                     ' Every weapon cvar is always written, 1 when checked and 0 otherwise, so an
                     ' unchecked weapon is explicitly disabled rather than left out.
                     sw.WriteLine("seta scr_allow_bar """ & "1" & """")
@@ -141,91 +138,91 @@ Partial Public Class Form1
 
 
                 ' Outputs MP40 Config
-                If Cb_AllowMP40.Checked = TrueHolder Then
+                If Cb_AllowMP40.Checked Then
                     sw.WriteLine("seta scr_allow_mp40 """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_mp40 """ & "0" & """")
                 End If
 
                 ' Outputs MP44 Config
-                If Cb_AllowMP44.Checked = TrueHolder Then
+                If Cb_AllowMP44.Checked Then
                     sw.WriteLine("seta scr_allow_mp44 """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_mp44 """ & "0" & """")
                 End If
 
                 ' Outputs PPSH Config
-                If Cb_AllowPPSH.Checked = TrueHolder Then
+                If Cb_AllowPPSH.Checked Then
                     sw.WriteLine("seta scr_allow_ppsh """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_ppsh """ & "0" & """")
                 End If
 
                 ' Outputs Sten Config
-                If Cb_AllowSten.Checked = TrueHolder Then
+                If Cb_AllowSten.Checked Then
                     sw.WriteLine("seta scr_allow_sten """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_sten """ & "0" & """")
                 End If
 
                 ' Outputs Thompson Config
-                If Cb_AllowThompson.Checked = TrueHolder Then
+                If Cb_AllowThompson.Checked Then
                     sw.WriteLine("seta scr_allow_thompson """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_thompson """ & "0" & """")
                 End If
 
                 ' Outputs Bren Config
-                If Cb_AllowBren.Checked = TrueHolder Then
+                If Cb_AllowBren.Checked Then
                     sw.WriteLine("seta scr_allow_bren """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_bren """ & "0" & """")
                 End If
 
                 ' Outputs M1Garand Config
-                If Cb_AllowM1Garand.Checked = TrueHolder Then
+                If Cb_AllowM1Garand.Checked Then
                     sw.WriteLine("seta scr_allow_m1garand """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_m1garand """ & "0" & """")
                 End If
 
                 ' Outputs Nagant Config
-                If Cb_AllowNagant.Checked = TrueHolder Then
+                If Cb_AllowNagant.Checked Then
                     sw.WriteLine("seta scr_allow_nagant """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_nagant """ & "0" & """")
                 End If
 
                 ' Outputs Enfield Config
-                If Cb_AllowEnfield.Checked = TrueHolder Then
+                If Cb_AllowEnfield.Checked Then
                     sw.WriteLine("seta scr_allow_enfield """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_enfield """ & "0" & """")
                 End If
 
                 ' Outputs Kar98k Config
-                If Cb_AllowKar98k.Checked = TrueHolder Then
+                If Cb_AllowKar98k.Checked Then
                     sw.WriteLine("seta scr_allow_kar98k """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_kar98k """ & "0" & """")
                 End If
 
                 ' Outputs M1Carbine Config
-                If Cb_AllowM1Carbine.Checked = TrueHolder Then
+                If Cb_AllowM1Carbine.Checked Then
                     sw.WriteLine("seta scr_allow_m1carbine """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_m1carbine """ & "0" & """")
                 End If
 
                 ' Outputs Kar98kSniper Config
-                If Cb_AllowKar98kSniper.Checked = TrueHolder Then
+                If Cb_AllowKar98kSniper.Checked Then
                     sw.WriteLine("seta scr_allow_kar98ksniper """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_kar98ksniper """ & "0" & """")
                 End If
 
                 ' Outputs Springfield Config
-                If Cb_AllowSpringfield.Checked = TrueHolder Then
+                If Cb_AllowSpringfield.Checked Then
                     sw.WriteLine("seta scr_allow_springfield """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_springfield """ & "0" & """")
                 End If
 
                 ' Outputs FG42 Config
-                If Cb_AllowFG42.Checked = TrueHolder Then
+                If Cb_AllowFG42.Checked Then
                     sw.WriteLine("seta scr_allow_fg42 """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_fg42 """ & "0" & """")
                 End If
 
                 ' Outputs Panzerfaust Config
-                If Cb_AllowPanzerfaust.Checked = TrueHolder Then
+                If Cb_AllowPanzerfaust.Checked Then
                     sw.WriteLine("seta scr_allow_panzerfaust """ & "1" & """")
                 Else : sw.WriteLine("seta scr_allow_panzerfaust """ & "0" & """")
                 End If
@@ -239,25 +236,25 @@ Partial Public Class Form1
                 sw.WriteLine("seta net_port """ & Tb_PortUsed.Text & """")
 
                 ' Outputs ForceRespawn
-                If Rb_ForceRespawnYes.Checked = TrueHolder Then
+                If Rb_ForceRespawnYes.Checked Then
                     sw.WriteLine("seta scr_forcerespawn """ & "1" & """")
                 Else : sw.WriteLine("seta scr_forcerespawn """ & "0" & """")
                 End If
 
                 ' Outputs Flood Protection
-                If Rb_FloodProtectOn.Checked = TrueHolder Then
+                If Rb_FloodProtectOn.Checked Then
                     sw.WriteLine("seta sv_floodprotect """ & "1" & """")
                 Else : sw.WriteLine("seta sv_floodprotect """ & "0" & """")
                 End If
 
                 ' Outputs Developer argument
-                If Rb_DeveloperOn.Checked = TrueHolder Then
+                If Rb_DeveloperOn.Checked Then
                     sw.WriteLine("seta developer """ & "1" & """")
                 Else : sw.WriteLine("seta developer """ & "0" & """")
                 End If
 
                 ' Outputs Pure
-                If Rb_PureOn.Checked = TrueHolder Then
+                If Rb_PureOn.Checked Then
                     sw.WriteLine("seta pure """ & "1" & """")
                 Else : sw.WriteLine("seta pure """ & "0" & """")
                 End If
@@ -266,7 +263,7 @@ Partial Public Class Form1
                 sw.WriteLine("seta g_log """ & Tb_LogFileName.Text & ".log" & """")
 
                 ' Outputs DrawFriend
-                If Rb_DrawFriendYes.Checked = TrueHolder Then
+                If Rb_DrawFriendYes.Checked Then
                     sw.WriteLine("seta scr_drawfriend """ & "1" & """")
                 Else : sw.WriteLine("seta scr_drawfriend """ & "0" & """")
                 End If
@@ -316,7 +313,7 @@ Partial Public Class Form1
                 sw.WriteLine("seta scr_bel_scorelimit """ & BELFraglimit & """")
 
                 ' outputs showcarrier
-                If Rb_ShowObjectCarrierYes.Checked = TrueHolder Then
+                If Rb_ShowObjectCarrierYes.Checked Then
                     sw.WriteLine("seta scr_re_showcarrier """ & "1" & """")
                 Else : sw.WriteLine("seta scr_re_showcarrier """ & "0" & """")
                 End If
@@ -384,10 +381,8 @@ Partial Public Class Form1
 
     Private Sub Cb_PrivateServer_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cb_PrivateServer.CheckedChanged
 
-        Dim TrueHolder As Boolean = True
-
         ' if private server is checked
-        If Cb_PrivateServer.Checked = TrueHolder Then
+        If Cb_PrivateServer.Checked Then
             ' These boxes are written to the file only when Cb_PrivateServer is checked at save
             ' time; enabling them here only controls whether they can be edited.
             Tb_PrivatePassword.Enabled = True
@@ -491,10 +486,9 @@ Partial Public Class Form1
     Private Sub B_ApplyGTSSettings_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_ApplyGTSSettings.Click
 
         If Not LimitBoxesHoldNumbers() Then Exit Sub
-        Dim TrueHolder As Boolean = True
 
         ' if TDM is selcted then put the Text Box values into the variables
-        If Rb_TDM.Checked = TrueHolder Then
+        If Rb_TDM.Checked Then
             ' Option Strict Off converts the text to Double using the current culture; the check
             ' above has made sure that each box this mode uses holds a number.
             TDMTimelimit = Tb_Timelimit.Text
@@ -502,13 +496,13 @@ Partial Public Class Form1
         End If
 
         ' if DM is selcted then put the Text Box values into the variables
-        If Rb_DM.Checked = TrueHolder Then
+        If Rb_DM.Checked Then
             DMTimelimit = Tb_Timelimit.Text
             DMFraglimit = Tb_Fraglimit.Text
         End If
 
         ' if SD is selcted then put the Text Box values into the variables
-        If Rb_SD.Checked = TrueHolder Then
+        If Rb_SD.Checked Then
             SDGracePeriod = Tb_GracePeriod.Text
             SDTimelimit = Tb_Timelimit.Text
             SDFraglimit = Tb_Fraglimit.Text
@@ -517,14 +511,14 @@ Partial Public Class Form1
         End If
 
         ' if BEL is selcted then put the Text Box values into the variables
-        If Rb_BEL.Checked = TrueHolder Then
+        If Rb_BEL.Checked Then
             BELAlivePointTime = Tb_AlivePointTime.Text
             BELTimelimit = Tb_Timelimit.Text
             BELFraglimit = Tb_Fraglimit.Text
         End If
 
         ' if RE is selcted then put the Text Box values into the variables
-        If Rb_RE.Checked = TrueHolder Then
+        If Rb_RE.Checked Then
             REGracePeriod = Tb_GracePeriod.Text
             RETimelimit = Tb_Timelimit.Text
             REFraglimit = Tb_Fraglimit.Text

@@ -135,7 +135,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cb_AllowFG42.CheckedChanged
+    Private Sub Cb_AllowFG42_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cb_AllowFG42.CheckedChanged
 
     End Sub
 

@@ -139,7 +139,7 @@ Partial Public Class Form1
         Me.Label36 = New System.Windows.Forms.Label
         Me.Tb_GracePeriod = New System.Windows.Forms.TextBox
         Me.Label35 = New System.Windows.Forms.Label
-        Me.Gb_DrawAvatar = New System.Windows.Forms.GroupBox
+        Me.Gb_DrawFriend = New System.Windows.Forms.GroupBox
         Me.Rb_DrawFriendNo = New System.Windows.Forms.RadioButton
         Me.Rb_DrawFriendYes = New System.Windows.Forms.RadioButton
         Me.Label24 = New System.Windows.Forms.Label
@@ -214,7 +214,7 @@ Partial Public Class Form1
         Me.Gb_Snipers.SuspendLayout()
         Me.TabPage3.SuspendLayout()
         Me.Gb_ShowObjectCarrier.SuspendLayout()
-        Me.Gb_DrawAvatar.SuspendLayout()
+        Me.Gb_DrawFriend.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.Gb_Pure.SuspendLayout()
         Me.Gb_Developer.SuspendLayout()

@@ -105,7 +105,7 @@ Partial Public Class Form1
         Me.Gb_Snipers.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)
         Me.Gb_ShowObjectCarrier.ResumeLayout(False)
-        Me.Gb_DrawAvatar.ResumeLayout(False)
+        Me.Gb_DrawFriend.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.Gb_Pure.ResumeLayout(False)
         Me.Gb_Developer.ResumeLayout(False)

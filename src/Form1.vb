@@ -56,7 +56,7 @@ Partial Public Class Form1
     Friend WithEvents Cb_AllowSpringfield As System.Windows.Forms.CheckBox
     Friend WithEvents Cb_AllowPPSH As System.Windows.Forms.CheckBox
     Friend WithEvents Cb_AllowPanzerfaust As System.Windows.Forms.CheckBox
-    Friend WithEvents Gb_DrawAvatar As System.Windows.Forms.GroupBox
+    Friend WithEvents Gb_DrawFriend As System.Windows.Forms.GroupBox
     Friend WithEvents Cb_AllowNagantSniper As System.Windows.Forms.CheckBox
     Friend WithEvents Cb_AllowNagant As System.Windows.Forms.CheckBox
     Friend WithEvents Cb_AllowMP44 As System.Windows.Forms.CheckBox
